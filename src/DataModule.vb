@@ -22,4 +22,17 @@ Module DataModule
     ''' </summary>
     Public gv_dbName As String = "CheckBook.db"
     Public gvYearRecord As String
+    Public gvSearchType As String
+    Public gvFromMonth As Integer
+    Public gvToMonth As Integer
+    Public gvYear As String
+
+    ''' <summary>
+    ''' The 4th Tuesday of the month after the one that holds dtFrom.
+    ''' </summary>
+    Public Function FourthTueOfNextMonth(dtFrom As Date) As Date
+        Dim dtFirst As Date = New Date(dtFrom.Year, dtFrom.Month, 1).AddMonths(1)
+        Dim intToTue As Integer = (DayOfWeek.Tuesday - dtFirst.DayOfWeek + 7) Mod 7
+        Return dtFirst.AddDays(intToTue + 21)
+    End Function
 End Module
