@@ -107,7 +107,7 @@ Public Class JobTests
     Public Sub ViewTransactionsListsNewestFirstWithTheBalance()
         SetUpBook("1000.00", "250.00")
         For Each desc In {"First", "Second", "Third"}
-            Execute("INSERT INTO TxData (txSortDate,txYear,txType,txAmount,txCKNum,txDesc,txBalance,txSearchMonth) VALUES ('Jan-2-2026',2026,'Deposit','1.00','',@p0,'1.00',1)", desc)
+            AddTx(2026, "Deposit", 1, desc)
         Next
         Execute("UPDATE CBBalanceTable SET cbBalance = '1234.50' WHERE BID = 1")
         Forms.frmStart.btnViewTX.PerformClick()
@@ -143,8 +143,7 @@ Public Class JobTests
         SetUpBook("1000.00", "250.00")
         For Each row In {Tuple.Create(2025, "Check", 3), Tuple.Create(2026, "Deposit", 3), Tuple.Create(2026, "Check", 3),
                          Tuple.Create(2026, "Check", 5), Tuple.Create(2026, "Interest", 7)}
-            Execute("INSERT INTO TxData (txSortDate,txYear,txType,txAmount,txCKNum,txDesc,txBalance,txSearchMonth) VALUES ('',@p0,@p1,'1.00','','','1.00',@p2)",
-                    row.Item1, row.Item2, row.Item3)
+            AddTx(row.Item1, row.Item2, row.Item3, "")
         Next
         Forms.frmStart.btnOtherSearches.PerformClick()
         Search(mode, txType, fromMonth, toMonth, year)

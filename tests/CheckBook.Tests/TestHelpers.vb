@@ -77,6 +77,12 @@ Friend Module TestHelpers
         End Using
     End Sub
 
+    ''' <summary>Seeds one transaction row of 1.00, as the search and list tests need.</summary>
+    Friend Sub AddTx(year As Integer, txType As String, month As Integer, desc As String)
+        Execute("INSERT INTO TxData (txSortDate,txYear,txType,txAmount,txCKNum,txDesc,txBalance,txSearchMonth) VALUES ('',@p0,@p1,'1.00','',@p2,'1.00',@p3)",
+                year, txType, desc, month)
+    End Sub
+
     ''' <summary>Each row of the query as its values joined by "|".</summary>
     Friend Function Rows(sql As String) As List(Of String)
         Dim result As New List(Of String)
