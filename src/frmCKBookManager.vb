@@ -15,16 +15,16 @@ Public Class frmCKBookManager
 
     ''' <summary>
     ''' InsertTxData runs first because it rewrites tbNewBal. UpdateCBBalance then stores that same
-    ''' text, so the new row and the stored balance agree.
+    ''' text, so the new row and the stored balance agree. If the row is not
+    ''' written, the balance stays.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        Call InsertTxData()
-        Call UpdateCBBalance()
+        If InsertTxData() Then Call UpdateCBBalance()
         frmStart.Show()
         Me.Close()
     End Sub
 
-    Private Sub InsertTxData()
+    Private Function InsertTxData() As Boolean
 
         ' The "n" preview from POST would store "1,234.50". Rewriting it gives "1234.50", so the
         ' stored balance has no separators.
@@ -48,10 +48,12 @@ Public Class frmCKBookManager
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     MsgBox("Error " & ex.ToString())
+                    Return False
                 End Try
             End Using
         End Using
-    End Sub
+        Return True
+    End Function
 
     Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
         frmStart.Show()

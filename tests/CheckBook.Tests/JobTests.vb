@@ -69,6 +69,20 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub TransactionKeepsTheBalanceWhenItsRowIsNotSaved()
+        SetUpBook("1000.00", "250.00")
+        Forms.frmStart.btnDeposit.PerformClick()
+        Dim manager = Forms.frmCKBookManager
+        manager.tbAmount.Text = "300.00"
+        manager.tbDesc.Text = "Paycheck"
+        manager.btnPost.PerformClick()
+        Execute("DROP TABLE TxData")
+        manager.btnSave.PerformClick()
+        Assert.Equal({"MessageBox"}, Dialogs)
+        Assert.Equal({"1|1000.00"}, Rows("SELECT * FROM CBBalanceTable"))
+    End Sub
+
+    <Fact>
     Public Sub CorrectionsRaiseAndLowerTheBalance()
         SetUpBook("1000.00", "250.00")
         For Each correction In {Tuple.Create("btnIncrease", "Increase", "1050.00"), Tuple.Create("btnDecrease", "Decrease", "1030.00")}
