@@ -39,7 +39,7 @@ Public Class frmNewData
             tbBeginBal.Focus()
             Exit Sub
         End If
-        Dim decBB As Decimal = CDec(tbBeginBal.Text)
+        Dim decBB As Decimal = CDec(Val(sBB))
         ' The pattern still accepts "0.00" and ".00", so zero is rejected here.
         If Convert.ToDouble(decBB) <= 0 Then
             MessageBox.Show("Enter Positive Amount")
@@ -60,7 +60,7 @@ Public Class frmNewData
             Exit Sub
         End If
 
-        If CDbl(tbDepositAmt.Text) <= 0 Then
+        If Val(sSSDeposit) <= 0 Then
             MessageBox.Show("Enter Positive Amount")
             tbDepositAmt.Focus()
             Exit Sub
@@ -72,11 +72,9 @@ Public Class frmNewData
             Exit Sub
         End If
 
-        ' Each insert opens its own connection, and a failure only sets tbMessage. The later
-        ' inserts still run and the form still closes.
-        InsertSSData()
-        InsertDateInfo()
-        InsertBBalance()
+        ' Each insert opens its own connection. A failure sets tbMessage and stops the save, so
+        ' the later inserts do not run and the form stays open with that message.
+        If Not (InsertSSData() AndAlso InsertDateInfo() AndAlso InsertBBalance()) Then Exit Sub
 
         frmStart.Show()
         Me.Close()
@@ -94,7 +92,7 @@ Public Class frmNewData
         tbDate.ReadOnly = False
     End Sub
 
-    Private Sub InsertSSData()
+    Private Function InsertSSData() As Boolean
         Using conn As SQLiteConnection = New SQLiteConnection(String.Format("Data Source = '{0}';Version=3;", gv_dbName))
             conn.Open()
             Using cmd As SQLiteCommand = New SQLiteCommand()
@@ -109,11 +107,13 @@ Public Class frmNewData
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     tbMessage.Text = "SSData Table Failed"
+                    Return False
                 End Try
             End Using
         End Using
-    End Sub
-    Private Sub InsertDateInfo()
+        Return True
+    End Function
+    Private Function InsertDateInfo() As Boolean
         Using conn As SQLiteConnection = New SQLiteConnection(String.Format("Data Source = '{0}';Version=3;", gv_dbName))
             conn.Open()
             Using cmd As SQLiteCommand = New SQLiteCommand()
@@ -124,11 +124,13 @@ Public Class frmNewData
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     tbMessage.Text = "DateInfo Table Failed"
+                    Return False
                 End Try
             End Using
         End Using
-    End Sub
-    Private Sub InsertBBalance()
+        Return True
+    End Function
+    Private Function InsertBBalance() As Boolean
         Using conn As SQLiteConnection = New SQLiteConnection(String.Format("Data Source = '{0}';Version=3;", gv_dbName))
             conn.Open()
             Using cmd As SQLiteCommand = New SQLiteCommand()
@@ -139,10 +141,12 @@ Public Class frmNewData
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     tbMessage.Text = "CBBalance Table Failed"
+                    Return False
                 End Try
             End Using
         End Using
-    End Sub
+        Return True
+    End Function
     Public Sub makeDB()
         ' When the database file already exists, nothing is created and tbMessage keeps its text.
         ' btnMakeDB_Click still unlocks the inputs afterwards.
@@ -156,6 +160,7 @@ Public Class frmNewData
                 makeSSData()
                 makeCBBalance()
                 makeTxData()
+                conn.Close()
             Catch ex As Exception
                 tbMessage.Text = "DB and Tables NOT Created"
             End Try
