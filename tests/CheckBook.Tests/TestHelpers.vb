@@ -31,10 +31,10 @@ Friend Module TestHelpers
         gvTxType = Nothing
         Dialogs.Clear()
         AlertTexts.Clear()
-        If tmrDialogs Is Nothing Then
-            tmrDialogs = New Timer With {.Interval = 20}
-            tmrDialogs.Start()
-        End If
+        ' A Mono timer ticks only in its own thread's message loop, so each test starts its own.
+        tmrDialogs?.Dispose()
+        tmrDialogs = New Timer With {.Interval = 20}
+        tmrDialogs.Start()
     End Sub
 
     Private Sub tmrDialogs_Tick(sender As Object, e As EventArgs) Handles tmrDialogs.Tick
