@@ -15,8 +15,8 @@ Public Class frmCKBookManager
 
     ''' <summary>
     ''' InsertTxData runs first because it rewrites tbNewBal. UpdateCBBalance then stores that same
-    ''' text, so the new row and the stored balance agree. If the row is not
-    ''' written, the balance stays.
+    ''' text, so the new row and the stored balance agree. If the row is not written,
+    ''' the stored balance stays as it was.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If InsertTxData() Then Call UpdateCBBalance()
