@@ -8,7 +8,7 @@ Imports System.Data.SQLite
 ''' </summary>
 Public Class frmViewTX
 
-    Dim strTotalBal As Decimal
+    Dim decTotalBal As Decimal
 
 
     Private Sub frmViewTX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -81,12 +81,12 @@ Public Class frmViewTX
     Private Sub ViewSearches()
 
         Dim sTID As Integer
-        Dim swTxDate As String
-        Dim szTxType As String
-        Dim dblTxAmt As Decimal
+        Dim sTxDate As String
+        Dim sTxType As String
+        Dim decTxAmt As Decimal
         Dim sCKNum As String
         Dim sDesc As String
-        Dim dblBalance As Decimal
+        Dim decBalance As Decimal
         Dim iCount As Integer
         Dim iLoop As Integer
 
@@ -131,19 +131,19 @@ Public Class frmViewTX
                         ' TID is held as an Integer, so the sort compares numbers rather than
                         ' text.
                         sTID = DR("TID")
-                        swTxDate = DR("txSortDate").ToString()
-                        szTxType = DR("txType").ToString()
-                        dblTxAmt = DR("txAmount")
+                        sTxDate = DR("txSortDate").ToString()
+                        sTxType = DR("txType").ToString()
+                        decTxAmt = DR("txAmount")
                         sCKNum = DR("txCKNum").ToString()
                         sDesc = DR("txDesc").ToString()
-                        dblBalance = DR("txBalance")
+                        decBalance = DR("txBalance")
 
                         dgvTX.Columns(3).DefaultCellStyle.Format = "N"
                         dgvTX.Columns(6).DefaultCellStyle.Format = "N"
 
                         ' The values must follow the column order set in StyleDGV, with the narrow
                         ' eighth column getting only the spacer.
-                        dgvTX.Rows.Add(sTID, swTxDate, szTxType, dblTxAmt, sCKNum, sDesc, dblBalance, sSpace)
+                        dgvTX.Rows.Add(sTID, sTxDate, sTxType, decTxAmt, sCKNum, sDesc, decBalance, sSpace)
 
                         iCount = iCount + 1
 
@@ -170,15 +170,11 @@ Public Class frmViewTX
                     Next
                 End If
 
-                lblAmt.Text = String.Format("Current Balance  {0:MMMM d yyyy}", Date.Today)
-
-                Dim dayDate As Date = Date.Today
-                Dim strDate As String = dayDate.ToString("MMM d yyyy")
-                lblAmt.Text = "Current Balance  " & strDate
+                lblAmt.Text = "Current Balance  " & Date.Today.ToString("MMM d yyyy")
 
                 ' Opens its own connection while the one above is still open.
                 GetCBBalance()
-                tbBal.Text = "$ " & String.Format("{0:n}", strTotalBal)
+                tbBal.Text = "$ " & String.Format("{0:n}", decTotalBal)
 
             End Using
 
@@ -190,7 +186,7 @@ Public Class frmViewTX
 
     ''' <summary>
     ''' Reads the balance from the row with BID '1'. If several rows match, the last one read wins.
-    ''' If none match, strTotalBal keeps its earlier value, which starts at 0.
+    ''' If none match, decTotalBal keeps its earlier value, which starts at 0.
     ''' </summary>
     Sub GetCBBalance()
 
@@ -200,7 +196,7 @@ Public Class frmViewTX
             Using cmd As New SQLiteCommand("SELECT * FROM CBBalanceTable WHERE BID = '1'", conn)
                 Using DR As SQLiteDataReader = cmd.ExecuteReader()
                     Do While DR.Read
-                        strTotalBal = DR("cbBalance").ToString()
+                        decTotalBal = DR("cbBalance").ToString()
                     Loop
 
                 End Using
