@@ -3,7 +3,7 @@ Imports System.Data.SQLite
 Public Class frmStart
     Public connStr As String = "Data Source={0};Version=3;"
     Public conn As SQLiteConnection
-    Dim varToday, varFTue, varSearchDate As Date
+    Dim varFTue, varSearchDate As Date
 
     Private Sub frmStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If My.Computer.FileSystem.FileExists(gv_dbName) Then
@@ -46,7 +46,7 @@ Public Class frmStart
         ' runs.
         If varToday > varSearchDate Then
             'Go get the new date. Invoke function in DataModule that finds next months 4th Tuesday
-            varFTue = "" & FourthTueOfNextMonth(Date.Today).ToString("yyyy-M-d")
+            varFTue = FourthTueOfNextMonth(Date.Today)
 
             'Write this new date to the DB so this won't launch again.
             WriteNewFourthTue()
@@ -59,7 +59,7 @@ Public Class frmStart
         Using con As SQLiteConnection = New SQLiteConnection(String.Format("Data Source = '{0}';Version=3;", gv_dbName))
             Using cmd As SQLiteCommand = New SQLiteCommand("UPDATE DateInfoTable SET diTESTdate = @diTESTdate WHERE DID = 1;", con)
                 con.Open()
-                ' Stored as unpadded text in yyyy-M-d form, the same format the string above used.
+                ' Stored as unpadded text in yyyy-M-d form.
                 cmd.Parameters.Add("@diTESTdate", DbType.String).Value = varFTue.ToString("yyyy-M-d")
                 cmd.ExecuteNonQuery()
             End Using
@@ -81,7 +81,7 @@ Public Class frmStart
         frmCKBookManager.Show()
         Me.Close()
     End Sub
-    Private Sub btnWithdrawl_Click(sender As Object, e As EventArgs) Handles btnWithdrawal.Click
+    Private Sub btnWithdrawal_Click(sender As Object, e As EventArgs) Handles btnWithdrawal.Click
         gvTxType = "Withdrawal"
         testDates()
         frmCKBookManager.Show()
@@ -113,8 +113,8 @@ Public Class frmStart
         Me.Close()
     End Sub
     Public Sub frmStart_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles MyBase.KeyPress
-        ' KeyPreview is set, so Escape (27) exits even while a button has focus.
-        If Asc(e.KeyChar) = 27 Then Application.Exit()
+        ' KeyPreview is set, so Escape exits even while a button has focus.
+        If Asc(e.KeyChar) = Keys.Escape Then Application.Exit()
 
     End Sub
 End Class
