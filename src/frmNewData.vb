@@ -41,7 +41,7 @@ Public Class frmNewData
         End If
         Dim decBB As Decimal = CDec(Val(sBB))
         ' The pattern still accepts "0.00" and ".00", so zero is rejected here.
-        If Convert.ToDouble(decBB) <= 0 Then
+        If decBB <= 0 Then
             MessageBox.Show("Enter Positive Amount")
             tbBeginBal.Focus()
             Exit Sub
@@ -168,8 +168,7 @@ Public Class frmNewData
     End Sub
 
     Public Sub makeDateInfo()
-        Dim sql As String = String.Empty
-        sql = "CREATE TABLE IF NOT EXISTS DateInfoTable(
+        Dim sql As String = "CREATE TABLE IF NOT EXISTS DateInfoTable(
                         DID INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT,
                         diTESTdate TEXT)"
 
@@ -190,8 +189,7 @@ Public Class frmNewData
         End If
     End Sub
     Public Sub makeSSData()
-        Dim sql As String = String.Empty
-        sql = "CREATE TABLE IF NOT EXISTS SSDataTable(
+        Dim sql As String = "CREATE TABLE IF NOT EXISTS SSDataTable(
                         SID INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT,
                         ssAmount TEXT,
                         ssType TEXT,
@@ -212,8 +210,7 @@ Public Class frmNewData
         End If
     End Sub
     Public Sub makeCBBalance()
-        Dim sql As String = String.Empty
-        sql = "CREATE TABLE IF NOT EXISTS CBBalanceTable(
+        Dim sql As String = "CREATE TABLE IF NOT EXISTS CBBalanceTable(
                         BID INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT,
                         cbBalance TEXT)"
 
@@ -232,8 +229,7 @@ Public Class frmNewData
         End If
     End Sub
     Public Sub makeTxData()
-        Dim sql As String = String.Empty
-        sql = "CREATE TABLE IF NOT EXISTS TxData(
+        Dim sql As String = "CREATE TABLE IF NOT EXISTS TxData(
                         TID INTEGER NOT NULL PRIMARY KEY AUTOINCREMENT,
                         txSortDate TEXT,
                         txYear INTEGER,
@@ -265,8 +261,7 @@ Public Class frmNewData
 
     Private Sub btnGet_Click(sender As Object, e As EventArgs) Handles btnGet.Click
         Dim dtToday As Date = Date.Today
-        ' Formatting and parsing again keeps only the date part of the computed day.
-        Dim dtCBDate As Date = CDate(FourthTueOfNextMonth(Date.Today).ToString("yyyy-M-d"))
+        Dim dtCBDate As Date = FourthTueOfNextMonth(Date.Today)
         ' tbDate is filled only when the day is after today. Otherwise it stays empty, GET is
         ' hidden, and Save stops at "Click GET for Value".
         If dtToday < dtCBDate Then
