@@ -74,8 +74,7 @@ Public Class frmCKBookManager
 
         tbDateToday.Text = dt.ToString("MMM-d-yyyy")
         YEAR = dt.ToString("yyyy")
-        ' "MM" gives "03", so the search month is 3. It is always 1 to 12.
-        intSearchMonth = CInt(dt.ToString("MM"))
+        intSearchMonth = dt.Month
         If gvTxType = "Check" Then
             lblCKNum.Visible = True
             tbCKNum.Visible = True
